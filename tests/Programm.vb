@@ -1,0 +1,48 @@
+''' <summary>
+''' Startet frmCalc für jeden Test neu, wie das Programm es startet: als Standardinstanz, mit den
+''' Standardwerten der Einstellungen.
+''' </summary>
+Module Programm
+
+    Function Starten() As frmCalc
+        gblnSave = False
+        App.Forms.frmCalc = Nothing
+        App.Forms.frmTolWidth = Nothing
+        App.Forms.frmTolSynthese = Nothing
+        App.Settings.Reload()
+        gblnErw = False
+
+        App.Forms.frmCalc.Show()
+        Application.DoEvents()
+
+        Return App.Forms.frmCalc
+    End Function
+
+    ''' <summary>
+    ''' Gibt das gezeigte Element frei (ISO 14405) ein.
+    ''' </summary>
+    Sub Element(ByVal f As frmCalc, ByVal N As String, ByVal Go As String, ByVal Gu As String, ByVal plus As Boolean, ByVal Verteilung As Integer)
+        f.edtNi.Text = N
+        f.edtGoi.Text = Go
+        f.edtGui.Text = Gu
+        f.rbtDirPlus.Checked = plus
+        f.rbtDirMinus.Checked = Not plus
+        f.cmbDist.SelectedIndex = Verteilung
+    End Sub
+
+    ''' <summary>
+    ''' Beantwortet den nächsten Dateidialog mit der Datei strPfad.
+    ''' </summary>
+    Sub DateiWaehlen(ByVal strPfad As String)
+        Dim tmr As New Timer With {.Interval = 300}
+
+        AddHandler tmr.Tick, Sub()
+                                 tmr.Stop()
+                                 Dim dlg As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                                 dlg.ActiveControl.Text = strPfad
+                                 CType(dlg.AcceptButton, Button).PerformClick()
+                             End Sub
+        tmr.Start()
+    End Sub
+
+End Module

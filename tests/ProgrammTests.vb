@@ -1,0 +1,24 @@
+Public Class ProgrammTests
+
+    <Fact>
+    Public Sub Start_zeigt_ein_Element_und_den_Titel()
+        Dim f As frmCalc = Starten()
+
+        Assert.Equal("Maßelement 1 von 1", f.grpElement.Text)
+        Assert.Equal("stat:tol", f.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Beenden_schliesst_ohne_Frage_und_setzt_die_Kette_zurueck()
+        Dim f As frmCalc = Starten()
+
+        f.btnAdd.PerformClick()
+        gblnSave = False
+        f.mniClose.PerformClick()
+        Application.DoEvents()
+
+        Assert.True(f.IsDisposed)
+        Assert.Equal(1, App.Settings.IDMax)
+    End Sub
+
+End Class
