@@ -790,7 +790,8 @@ Public Class frmCalc
         SetValues()
 
         If My.Settings.IDMax = 1 Then
-            Array.Clear(adblValue, 0, gintCol - 1)
+            Array.Clear(adblValue, 0, adblValue.Length)
+            frmCalc_Refresh(True)
         Else
             If My.Settings.IDMax = My.Settings.ID Then
                 My.Settings.IDMax = My.Settings.IDMax - 1
@@ -811,9 +812,9 @@ Public Class frmCalc
                 My.Settings.IDMax = My.Settings.IDMax - 1
                 ReDim Preserve adblValue(gintCol, My.Settings.IDMax)
             End If
-        End If
 
-        frmCalc_Refresh(True)
+            frmCalc_Refresh(False)
+        End If
     End Sub
 
     Private Sub G_Refresh()

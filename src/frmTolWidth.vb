@@ -64,8 +64,9 @@ Public Class frmTolWidth
 		Dim i As Integer
 
 		For i = 0 To My.Settings.IDMax - gintIDMin
-			If frmCalc.adblValue(7, My.Settings.ID - gintIDMin) = 3 Then
-				frmCalc.adblValue(11, My.Settings.ID - gintIDMin) = My.Settings.TolWidth ^ 2
+			If frmCalc.adblValue(7, i) = 3 Then
+				frmCalc.adblValue(11, i) = My.Settings.TolWidth ^ 2
+				frmCalc.adblValue(12, i) = Math.Abs(frmCalc.adblValue(2, i) - frmCalc.adblValue(3, i)) / Math.Sqrt(frmCalc.adblValue(11, i))
 			End If
 		Next
 

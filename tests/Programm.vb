@@ -31,6 +31,14 @@ Module Programm
     End Sub
 
     ''' <summary>
+    ''' Aktiviert das Formular, wie es ein Fenstermanager beim Anzeigen tut: unter Xvfb ohne
+    ''' Fenstermanager meldet Mono das Aktivieren nicht.
+    ''' </summary>
+    Sub Aktivieren(ByVal frm As Form)
+        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
     ''' Beantwortet den nächsten Dateidialog mit der Datei strPfad.
     ''' </summary>
     Sub DateiWaehlen(ByVal strPfad As String)

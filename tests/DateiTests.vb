@@ -1,0 +1,41 @@
+Public Class DateiTests
+
+    <Fact>
+    Public Sub Gespeicherte_Kette_kommt_beim_Oeffnen_gleich_zurueck()
+        Dim strDatei As String = IO.Path.Combine(IO.Path.GetTempPath(), "statTol_kette.tol")
+        Dim f As frmCalc = Starten()
+
+        IO.File.Delete(strDatei)
+        Element(f, "40", "0.1", "-0.1", True, 1)
+        f.btnAdd.PerformClick()
+        Element(f, "25", "0.05", "0", False, 3)
+        f.btnAdd.PerformClick()
+        Element(f, "10", "0.2", "0", False, 2)
+        f.edtTrapQ.Text = "0.5"
+        f.btnCalc.PerformClick()
+        Dim astrErgebnis() As String = {f.edtAritM.Text, f.edtAritT.Text, f.edtStatM.Text, f.edtStats.Text, f.edtTs.Text}
+
+        DateiWaehlen(strDatei)
+        f.mniSave.PerformClick()
+        f.mniNew.PerformClick()
+        Assert.Equal("Maßelement 1 von 1", f.grpElement.Text)
+
+        DateiWaehlen(strDatei)
+        f.mniOpen.PerformClick()
+        Assert.Equal("stat:tol [" & strDatei & "]", f.Text)
+        Assert.Equal("Maßelement 1 von 3", f.grpElement.Text)
+        Assert.Equal("40", f.edtNi.Text)
+        Assert.Equal("Dreieck", f.cmbDist.Text)
+        f.btnRight.PerformClick()
+        Assert.Equal("25", f.edtNi.Text)
+        Assert.Equal("0.05", f.edtGoi.Text)
+        Assert.True(f.rbtDirMinus.Checked)
+        Assert.Equal("Normal", f.cmbDist.Text)
+        f.btnRight.PerformClick()
+        Assert.Equal("0.5", f.edtTrapQ.Text)
+
+        f.btnCalc.PerformClick()
+        Assert.Equal(astrErgebnis, {f.edtAritM.Text, f.edtAritT.Text, f.edtStatM.Text, f.edtStats.Text, f.edtTs.Text})
+    End Sub
+
+End Class
