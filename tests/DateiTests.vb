@@ -38,4 +38,26 @@ Public Class DateiTests
         Assert.Equal(astrErgebnis, {f.edtAritM.Text, f.edtAritT.Text, f.edtStatM.Text, f.edtStats.Text, f.edtTs.Text})
     End Sub
 
+    <Fact>
+    Public Sub INIDatei_ersetzt_Schluessel_und_liest_sonst_den_Standardwert()
+        Dim strDatei As String = IO.Path.Combine(IO.Path.GetTempPath(), "statTol_ini.tol")
+        Dim ini As New Ini.INIDatei
+
+        IO.File.Delete(strDatei)
+        Assert.Equal("0", ini.IniRead(strDatei, 0, 1, 0, 1024))
+        Assert.Equal(0, ini.IniSectionCount(strDatei))
+
+        ini.IniWrite(strDatei, 0, 10, "a")
+        ini.IniWrite(strDatei, 1, 1, "b")
+        ini.IniWrite(strDatei, 0, 1, "c")
+        ini.IniWrite(strDatei, 0, 10, "123456")
+        Assert.Equal(2, ini.IniSectionCount(strDatei))
+        Assert.Equal("c", ini.IniRead(strDatei, 0, 1, 0, 1024))
+        Assert.Equal("123456", ini.IniRead(strDatei, 0, 10, 0, 1024))
+        Assert.Equal("1234", ini.IniRead(strDatei, 0, 10, 0, 5))
+        Assert.Equal("b", ini.IniRead(strDatei, 1, 1, 0, 1024))
+        Assert.Equal("x", ini.IniRead(strDatei, 1, 2, "x", 1024))
+        Assert.Equal("x", ini.IniRead(strDatei, 2, 1, "x", 1024))
+    End Sub
+
 End Class

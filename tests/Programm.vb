@@ -39,18 +39,33 @@ Module Programm
     End Sub
 
     ''' <summary>
-    ''' Beantwortet den nächsten Dateidialog mit der Datei strPfad.
+    ''' Führt aktion mit dem nächsten modalen Dialog aus, sobald er offen ist.
     ''' </summary>
-    Sub DateiWaehlen(ByVal strPfad As String)
+    Sub ImDialog(ByVal aktion As Action(Of Form))
         Dim tmr As New Timer With {.Interval = 300}
 
         AddHandler tmr.Tick, Sub()
                                  tmr.Stop()
-                                 Dim dlg As Form = Application.OpenForms(Application.OpenForms.Count - 1)
-                                 dlg.ActiveControl.Text = strPfad
-                                 CType(dlg.AcceptButton, Button).PerformClick()
+                                 aktion(Application.OpenForms(Application.OpenForms.Count - 1))
                              End Sub
         tmr.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Beantwortet den nächsten Dateidialog mit der Datei strPfad.
+    ''' </summary>
+    Sub DateiWaehlen(ByVal strPfad As String)
+        ImDialog(Sub(dlg)
+                     dlg.ActiveControl.Text = strPfad
+                     CType(dlg.AcceptButton, Button).PerformClick()
+                 End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Beantwortet die nächste Frage mit der Schaltfläche strText ("Yes", "No", "Cancel").
+    ''' </summary>
+    Sub Antworten(ByVal strText As String)
+        ImDialog(Sub(dlg) dlg.Controls.OfType(Of Button)().First(Function(b) b.Text = strText).PerformClick())
     End Sub
 
 End Module

@@ -21,4 +21,19 @@ Public Class ProgrammTests
         Assert.Equal(1, App.Settings.IDMax)
     End Sub
 
+    <Fact>
+    Public Sub Speicherfrage_Abbrechen_laesst_offen_und_Nein_setzt_zurueck()
+        Dim f As frmCalc = Starten()
+
+        f.btnAdd.PerformClick()
+        Antworten("Cancel")
+        f.mniClose.PerformClick()
+        Assert.False(f.IsDisposed)
+        Assert.Equal("Maßelement 2 von 2", f.grpElement.Text)
+
+        Antworten("No")
+        f.mniNew.PerformClick()
+        Assert.Equal("Maßelement 1 von 1", f.grpElement.Text)
+    End Sub
+
 End Class
