@@ -13,7 +13,7 @@ Public Class ProgrammTests
         Dim f As frmCalc = Starten()
 
         f.btnAdd.PerformClick()
-        gblnSave = False
+        f.mniCalc1_save.PerformClick()
         f.mniClose.PerformClick()
         Application.DoEvents()
 
