@@ -50,7 +50,7 @@ Public Class BerechnungTests
     End Sub
 
     <Fact>
-    Public Sub Einzelmass_Erweiterung_ohne_Normteil()
+    Public Sub Einzelmass_Erweiterung_weitet_alle_ausser_dem_Normteil()
         Dim f As frmCalc = Starten()
 
         Element(f, "30", "0.1", "-0.1", True, 0)
