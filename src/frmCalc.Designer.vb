@@ -538,6 +538,7 @@ Partial Class frmCalc
         '
         'cmbDist
         '
+        Me.cmbDist.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbDist.FormattingEnabled = True
         Me.cmbDist.Location = New System.Drawing.Point(515, 24)
         Me.cmbDist.Name = "cmbDist"
@@ -722,8 +723,8 @@ Partial Class frmCalc
         '
         'cmbTolCharValue
         '
+        Me.cmbTolCharValue.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbTolCharValue.FormattingEnabled = True
-        Me.cmbTolCharValue.ItemHeight = 13
         Me.cmbTolCharValue.Location = New System.Drawing.Point(279, 75)
         Me.cmbTolCharValue.Name = "cmbTolCharValue"
         Me.cmbTolCharValue.Size = New System.Drawing.Size(47, 21)
@@ -731,8 +732,8 @@ Partial Class frmCalc
         '
         'cmbTolChar
         '
+        Me.cmbTolChar.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbTolChar.FormattingEnabled = True
-        Me.cmbTolChar.ItemHeight = 13
         Me.cmbTolChar.Location = New System.Drawing.Point(226, 76)
         Me.cmbTolChar.Name = "cmbTolChar"
         Me.cmbTolChar.Size = New System.Drawing.Size(47, 21)
