@@ -168,7 +168,9 @@ Public Class frmCalc
     Private Sub mniCalc1_delall_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mniCalc1_delall.Click
         ResetValues()
         frmCalc_Refresh(True)
-        ClearDrawValues(picPlan.CreateGraphics)
+        Using graficx As Graphics = picPlan.CreateGraphics
+            ClearDrawValues(graficx)
+        End Using
         gblnSave = False
     End Sub
 
@@ -659,11 +661,10 @@ Public Class frmCalc
         ' Booleans assigned to Double become -1 for True and 0 for False, which is why every flag
         ' is later tested against 0 rather than 1.
         adblValue(1, My.Settings.ID - gintIDMin) = rbtTolFree.Checked
-        ' The deviations get no numeric check, so empty or non-numeric text throws
-        ' InvalidCastException. In ISO 286 mode these boxes hold the limits G_Refresh computed
-        ' from the fit.
-        adblValue(2, My.Settings.ID - gintIDMin) = edtGoi.Text
-        adblValue(3, My.Settings.ID - gintIDMin) = edtGui.Text
+        ' Empty or non-numeric deviations store 0, as N does. In ISO 286 mode these boxes hold
+        ' the limits G_Refresh computed from the fit.
+        adblValue(2, My.Settings.ID - gintIDMin) = If(IsNumeric(edtGoi.Text), CDbl(edtGoi.Text), 0)
+        adblValue(3, My.Settings.ID - gintIDMin) = If(IsNumeric(edtGui.Text), CDbl(edtGui.Text), 0)
 
         Dim dblTol As Double = Math.Abs(adblValue(2, My.Settings.ID - gintIDMin) - adblValue(3, My.Settings.ID - gintIDMin))
 
@@ -692,8 +693,12 @@ Public Class frmCalc
             Dim uAbm As Double = adblValue(3, My.Settings.ID - gintIDMin)
 
             ' Deviations of ±0.1 give 18*0.04/0.03 = 24. If one deviation is zero the result is
-            ' 18. If both are zero the result is 0/0 = NaN.
-            adblValue(11, My.Settings.ID - gintIDMin) = 18 * (uAbm - oAbm) ^ 2 / (oAbm ^ 2 + uAbm ^ 2 - oAbm * uAbm)
+            ' 18. Equal deviations give T = 0 and so s = 0 for any k; 18 stands in for 0/0.
+            If oAbm = uAbm Then
+                adblValue(11, My.Settings.ID - gintIDMin) = 18
+            Else
+                adblValue(11, My.Settings.ID - gintIDMin) = 18 * (uAbm - oAbm) ^ 2 / (oAbm ^ 2 + uAbm ^ 2 - oAbm * uAbm)
+            End If
         ElseIf adblValue(7, My.Settings.ID - gintIDMin) = 2 Then 'Trapez
             If cmbDist.SelectedIndex = 2 And Not edtTrapQ.Text = "" Then
                 adblValue(11, My.Settings.ID - gintIDMin) = (1 + Convert.ToDouble(edtTrapQ.Text) ^ 2) * 24
@@ -966,6 +971,9 @@ Public Class frmCalc
         saveFD.RestoreDirectory = True
 
         If saveFD.ShowDialog = Windows.Forms.DialogResult.OK Then
+            ' The shown element is stored first, as Berechnen and paging do.
+            SetValues()
+
             ' FileName is passed ByRef, so VB copies the corrected path back into the property and
             ' the writes below go to the .tol file.
             s = SavePathCorrection(saveFD.FileName, "tol")
@@ -975,21 +983,23 @@ Public Class frmCalc
                     ini.IniWrite(saveFD.FileName, i, k, CStr(adblValue(k, i)))
                 Next k
             Next i
-        End If
 
-        Me.Text = title & " [" & s & "]"
-        gblnSave = False
+            Me.Text = title & " [" & s & "]"
+            gblnSave = False
+        End If
     End Sub
 
     ''' <summary>
-    ''' gblnSave True means unsaved changes. Yes saves and continues, No continues, and Cancel
-    ''' returns False to abort. Without changes this returns True without asking.
+    ''' gblnSave True means unsaved changes. Yes saves and continues, No continues, and Cancel,
+    ''' in the question or in the save dialog, returns False to abort. Without changes this
+    ''' returns True without asking.
     ''' </summary>
     Private Function Abfrage(ByVal s As String) As Boolean
         If gblnSave Then
             Select Case MsgBox(s, vbYesNoCancel, title) 'Speichern
                 Case vbYes
                     Speichern()
+                    If gblnSave Then Return False
                 Case vbCancel
                     Return False
             End Select

@@ -12,11 +12,13 @@ Public Class DateiTests
         f.btnAdd.PerformClick()
         Element(f, "10", "0.2", "0", False, 2)
         f.edtTrapQ.Text = "0.5"
-        f.btnCalc.PerformClick()
-        Dim astrErgebnis() As String = {f.edtAritM.Text, f.edtAritT.Text, f.edtStatM.Text, f.edtStats.Text, f.edtTs.Text}
 
+        ' Gespeichert wird auch das gezeigte Element, ohne vorher zu berechnen.
         DateiWaehlen(strDatei)
         f.mniSave.PerformClick()
+        f.btnCalc.PerformClick()
+        Dim astrErgebnis() As String = {f.edtAritM.Text, f.edtAritT.Text, f.edtStatM.Text, f.edtStats.Text, f.edtTs.Text}
+        Antworten("No")
         f.mniNew.PerformClick()
         Assert.Equal("Maßelement 1 von 1", f.grpElement.Text)
 

@@ -13,6 +13,11 @@ Public Class ElementTests
         f.edtNi.Text = "x"
         Assert.Equal("0.1", f.edtGo.Text)
         Assert.Equal("-0.2", f.edtGu.Text)
+
+        ' Ein leeres Abmaß zählt beim Berechnen als 0.
+        f.edtGoi.Text = ""
+        f.btnCalc.PerformClick()
+        Assert.Equal("0.2", f.edtAritT.Text)
     End Sub
 
     <Fact>

@@ -31,6 +31,15 @@ Public Class ProgrammTests
         Assert.False(f.IsDisposed)
         Assert.Equal("Maßelement 2 von 2", f.grpElement.Text)
 
+        ' Ja, dann den Speicherdialog abbrechen: nichts ist gespeichert, also bleibt es offen.
+        ImDialog(Sub(dlg)
+                     ImDialog(Sub(d) CType(d.CancelButton, Button).PerformClick())
+                     dlg.Controls.OfType(Of Button)().First(Function(b) b.Text = "Yes").PerformClick()
+                 End Sub)
+        f.mniClose.PerformClick()
+        Assert.False(f.IsDisposed)
+        Assert.Equal("stat:tol", f.Text)
+
         Antworten("No")
         f.mniNew.PerformClick()
         Assert.Equal("Maßelement 1 von 1", f.grpElement.Text)
