@@ -977,6 +977,8 @@ Public Class frmCalc
             ' FileName is passed ByRef, so VB copies the corrected path back into the property and
             ' the writes below go to the .tol file.
             s = SavePathCorrection(saveFD.FileName, "tol")
+            ' A chain saved over a longer one must not keep its extra sections.
+            IO.File.Delete(saveFD.FileName)
 
             For i As Integer = 0 To My.Settings.IDMax - gintIDMin
                 For k As Integer = 0 To gintCol - 1

@@ -5,7 +5,8 @@ Public Class DateiTests
         Dim strDatei As String = IO.Path.Combine(IO.Path.GetTempPath(), "statTol_kette.tol")
         Dim f As frmCalc = Starten()
 
-        IO.File.Delete(strDatei)
+        ' Eine ältere, längere Kette in der Datei wird ganz ersetzt.
+        IO.File.WriteAllText(strDatei, "[3]" & vbLf & "0=1" & vbLf)
         Element(f, "40", "0.1", "-0.1", True, 1)
         f.btnAdd.PerformClick()
         Element(f, "25", "0.05", "0", False, 3)
@@ -13,8 +14,10 @@ Public Class DateiTests
         Element(f, "10", "0.2", "0", False, 2)
         f.edtTrapQ.Text = "0.5"
 
-        ' Gespeichert wird auch das gezeigte Element, ohne vorher zu berechnen.
+        ' Gespeichert wird auch das gezeigte Element, ohne vorher zu berechnen; die Frage nach
+        ' dem Überschreiben wird mit OK beantwortet.
         DateiWaehlen(strDatei)
+        ImDialog(Sub(dlg) Antworten("OK"))
         f.mniSave.PerformClick()
         f.btnCalc.PerformClick()
         Dim astrErgebnis() As String = {f.edtAritM.Text, f.edtAritT.Text, f.edtStatM.Text, f.edtStats.Text, f.edtTs.Text}
