@@ -32,10 +32,8 @@ Public Class ProgrammTests
         Assert.Equal("Maßelement 2 von 2", f.grpElement.Text)
 
         ' Ja, dann den Speicherdialog abbrechen: nichts ist gespeichert, also bleibt es offen.
-        ImDialog(Sub(dlg)
-                     ImDialog(Sub(d) CType(d.CancelButton, Button).PerformClick())
-                     dlg.Controls.OfType(Of Button)().First(Function(b) b.Text = "Yes").PerformClick()
-                 End Sub)
+        Antworten("Yes")
+        ImDialog(Sub(dlg) ImDialog(Sub(d) CType(d.CancelButton, Button).PerformClick()))
         f.mniClose.PerformClick()
         Assert.False(f.IsDisposed)
         Assert.Equal("stat:tol", f.Text)
