@@ -404,18 +404,18 @@ Public Class frmCalc
     ''' order, since row 4 stores the index into this list.
     ''' </summary>
     Private Sub TolCharInit()
-        Dim strISO14405 As String() = {"A", "B", "C", "CD", "D", "E", "EF", "F", "FG", "G", "H", "JS", "J", "K", "M", "N", "P", "R", "S", "T", "U", "V", "X", "Y", "Z" _
+        Dim strHole As String() = {"A", "B", "C", "CD", "D", "E", "EF", "F", "FG", "G", "H", "JS", "J", "K", "M", "N", "P", "R", "S", "T", "U", "V", "X", "Y", "Z" _
                                 , "ZA", "ZB", "CZ"}
-        Dim strISO286 As String() = {"a", "b", "c", "cd", "d", "e", "ef", "f", "fg", "g", "h", "js", "j", "k", "m", "n", "p", "r", "s", "t", "u", "v", "x", "y", "z" _
+        Dim strShaft As String() = {"a", "b", "c", "cd", "d", "e", "ef", "f", "fg", "g", "h", "js", "j", "k", "m", "n", "p", "r", "s", "t", "u", "v", "x", "y", "z" _
                                 , "za", "zb", "cz"}
 
         cmbTolChar.Items.Clear()
 
-        For i As Integer = 0 To strISO14405.GetUpperBound(0)
+        For i As Integer = 0 To strHole.GetUpperBound(0)
             If My.Settings.shaft Then ' Welle
-                cmbTolChar.Items.Add(strISO286(i))
+                cmbTolChar.Items.Add(strShaft(i))
             Else ' Bohrung
-                cmbTolChar.Items.Add(strISO14405(i))
+                cmbTolChar.Items.Add(strHole(i))
             End If
         Next i
     End Sub
@@ -1018,20 +1018,20 @@ Public Class frmCalc
         Dim s() As String = Split(sPath, "\", -1, CompareMethod.Text)
         Dim sFile As String = s(UBound(s))
         Dim filn() As String = Split(sFile, ".")
-        Dim gsDummy As String = ""
-        Dim gsDummy2 As String = ""
+        Dim sName As String = ""
+        Dim sFolder As String = ""
         Dim i As Integer
 
         For i = 0 To UBound(s) - 1
-            gsDummy2 = gsDummy2 & s(i) & "\"
+            sFolder = sFolder & s(i) & "\"
         Next i
 
         For i = 0 To UBound(filn) - 1
-            gsDummy = gsDummy & filn(i) & "."
+            sName = sName & filn(i) & "."
         Next i
 
-        sPath = gsDummy2 & gsDummy & ext
+        sPath = sFolder & sName & ext
 
-        Return gsDummy & ext
+        Return sName & ext
     End Function
 End Class
