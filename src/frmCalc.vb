@@ -189,7 +189,6 @@ Public Class frmCalc
 
     Private Sub mniCalc_EErw_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mniCalc_EErw.Click
         gblnErw = Not gblnErw
-        Dim dbl As Double = 0
 
         SetValues()
         ' CalcErw reads erw as left by the last CalcValues run. The Calc call below recomputes erw
@@ -469,7 +468,7 @@ Public Class frmCalc
         Dim dblVari As Double = 0 ' Varianz
         Dim dblStatM As Double = 0 ' Statistische Maß M0
 
-        For i As Integer = 0 To My.Settings.IDMax - 1
+        For i As Integer = 0 To My.Settings.IDMax - gintIDMin
             ' Direction is stored as a Boolean converted to Double, so "+" is -1 and "-" is 0. The
             ' term -2*d-1 maps these to +1 and -1. Example: N=10 adds 10 when counted "+" and -10
             ' when counted "-".
@@ -727,7 +726,7 @@ Public Class frmCalc
 
         My.Settings.shaft = False
         My.Settings.TolFree = False
-        My.Settings.ID = 1
+        My.Settings.ID = gintIDMin
         My.Settings.IDMax = 1
         gblnErw = False
 
@@ -735,13 +734,9 @@ Public Class frmCalc
     End Sub
 
     Public Sub Calc()
-        Dim dblMaxh As Double = 0
-
         SetValues()
 
-        dblMaxh = CalcValues()
-
-        DrawValues(dblMaxh)
+        DrawValues(CalcValues())
 
         gblnSave = True
     End Sub
@@ -948,7 +943,7 @@ Public Class frmCalc
 
             dblMaxh = CalcValues()
 
-            My.Settings.ID = 1
+            My.Settings.ID = gintIDMin
             frmCalc_Refresh(False)
 
             DrawValues(dblMaxh)

@@ -55,7 +55,7 @@ Public Class frmTolWidth
 
 	Private Sub btnTolWidth_Click(sender As System.Object, e As System.EventArgs) Handles btnTolWidth.Click
 
-		My.Settings.TolWidth = CStr(gdblTolWidth)
+		My.Settings.TolWidth = gdblTolWidth
 
 		Call Me.Close()
 
